@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Button_GoToSizing As System.Windows.Forms.Button
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButtonUNDO As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonREDO As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ComboBoxDesignFrontNecklines As System.Windows.Forms.ComboBox
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxDesignBodyStyles As System.Windows.Forms.ComboBox
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxDesignSleeveStyles As System.Windows.Forms.ComboBox
+    Friend WithEvents NumericUpDownAngleFrontL As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownAngleBack As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ToolStripButtonCALC As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripButtonGOTO As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents TEXTOUTPUTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GRAPHICOUTPUTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCalcALL As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCalcFL As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCalcFR As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCalcBack As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCalcSleeve As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NumericUpDown_Notchlong As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_Ragwide As System.Windows.Forms.NumericUpDown
+    Friend WithEvents COLLARDESIGNToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonTextFontSize As System.Windows.Forms.Button
+    Friend WithEvents ToolStripMenuItemStarterSizes As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComboBoxSizingMen As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxSizingWomen As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxSizingChild As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxSizingMisses As System.Windows.Forms.ComboBox
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents ButtonConvertInch_CM As System.Windows.Forms.Button
+    Friend WithEvents ButtonNewSizingReset As System.Windows.Forms.Button
+End Class

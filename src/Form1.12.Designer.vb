@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBoxEaseSize As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxEaseSex As System.Windows.Forms.ComboBox
+    Friend WithEvents ButtonTextClear As System.Windows.Forms.Button
+    Friend WithEvents ButtonTextPaste As System.Windows.Forms.Button
+    Friend WithEvents ButtonTextCopy As System.Windows.Forms.Button
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonTextUndo As System.Windows.Forms.Button
+    Friend WithEvents ButtonTextRedo As System.Windows.Forms.Button
+    Friend WithEvents TextBoxComments As System.Windows.Forms.TextBox
+    Friend WithEvents ToPatternOutputToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonPatternGraphic As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelStyle As System.Windows.Forms.Label
+    Friend WithEvents LabelNeckBack As System.Windows.Forms.Label
+    Friend WithEvents LabelNeckFront As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanelSelectStyle As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ComboBoxDesignBackNecklines As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBoxGraphicsLarge As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_DesignFR As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_DesignFL As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_DesignB As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_DesignS As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripButtonUndoALL As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButtonToPAINT As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItemCopyFR As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCopyFL As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCopyBack As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCopySleeve As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButtonFromPAINT As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItemPasteFR As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemPasteFL As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemPasteBack As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemPasteSleeve As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButtonDRAW As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownAngleSleeve As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_RagInset As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_VCutlong As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_VCutwide As System.Windows.Forms.NumericUpDown
+End Class
