@@ -622,7 +622,7 @@ Partial Public Class Form1
         'rect stores the size of the graphic bitmap.
         rect = New Rectangle(0, 0, PictureBoxGraphicsLarge.Image.Width, PictureBoxGraphicsLarge.Image.Height)
         ' Original is new instance of Bitmap object to fit the image pixel scalefactor 
-        original = New Bitmap(PictureBoxGraphicsLarge.Image.Width * X / Y, PictureBoxGraphicsLarge.Image.Height)
+        original = New Bitmap(CInt(PictureBoxGraphicsLarge.Image.Width * X / Y), PictureBoxGraphicsLarge.Image.Height)
         ' Create graphic object (gr) from the new bitmap
         gr = Graphics.FromImage(original)
         ' Graphics (gr) is rescaled horizontally by X / Y:
