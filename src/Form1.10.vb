@@ -446,9 +446,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This handler also runs for the design screen list but always reads ComboBoxNeckFront.
+    ''' The design screen list reaches this handler by setting ComboBoxNeckFront.Text.
     ''' </summary>
-    Private Sub ComboBoxNeckFront_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNeckFront.SelectedIndexChanged, ComboBoxDesignFrontNecklines.SelectedIndexChanged
+    Private Sub ComboBoxNeckFront_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNeckFront.SelectedIndexChanged
         ' Indexes 0 to 12 map to the same value. An index of -1 (no selection) or any higher index
         ' leaves NF as it was.
         Select Case ComboBoxNeckFront.SelectedIndex
@@ -487,7 +487,7 @@ Partial Public Class Form1
         ComboBoxNeckBack.BackColor = Color.White
     End Sub
 
-    Private Sub ComboBoxNeckBack_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNeckBack.SelectedIndexChanged, ComboBoxDesignBackNecklines.SelectedIndexChanged
+    Private Sub ComboBoxNeckBack_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNeckBack.SelectedIndexChanged
 
         ' Indexes 0 to 14 map to the same value, and any other index leaves NB unchanged.
         Select Case ComboBoxNeckBack.SelectedIndex
