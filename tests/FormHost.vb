@@ -3,16 +3,19 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Creates Form1 as the program does and reaches its private fields and routines, which the
-''' tests read and call by name.
+''' Creates Form1 as the program does, with its program folder (PATHNAME) set to the folder the
+''' program was built into, and reaches its private fields and routines by name.
 ''' </summary>
 Public Class FormHost
     Implements IDisposable
 
+    Public Shared ReadOnly FOLDER As String = Path.GetDirectoryName(GetType(LorroRel.Form1).Assembly.Location)
     Public ReadOnly Form As New LorroRel.Form1
     Private Const ALL As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
 
     Public Sub New()
+        Me("PATHNAME") = FOLDER
+        Me("UMPATH") = FOLDER & "\RESOURCES\MANUALXV.HTM"
         Form.Show()
         Application.DoEvents()
     End Sub
@@ -33,18 +36,65 @@ Public Class FormHost
         Return GetType(LorroRel.Form1).GetMethod(NAME, ALL).Invoke(Form, ARGS)
     End Function
 
-    ''' <summary>Clicks a button or menu item, or any control, by its field name.</summary>
+    Public Function Num(ByVal NAME As String) As NumericUpDown
+        Return CType(Me(NAME), NumericUpDown)
+    End Function
+
+    Public Function Combo(ByVal NAME As String) As ComboBox
+        Return CType(Me(NAME), ComboBox)
+    End Function
+
+    Public Function Picture(ByVal NAME As String) As Bitmap
+        Return CType(CType(Me(NAME), PictureBox).Image, Bitmap)
+    End Function
+
+    ''' <summary>Clicks a button, menu item or other control by its field name.</summary>
     Public Sub Click(ByVal NAME As String)
         Dim C As Object = Me(NAME)
         If TypeOf C Is ToolStripItem Then
             CType(C, ToolStripItem).PerformClick()
-        ElseIf TypeOf C Is Button Then
-            CType(C, Button).PerformClick()
         Else
             GetType(Control).GetMethod("OnClick", ALL).Invoke(C, New Object() {EventArgs.Empty})
         End If
         Application.DoEvents()
     End Sub
+
+    ''' <summary>START, a men's starter size 40 (SG 8, RG 12), then the design screen.</summary>
+    Public Sub Design()
+        Click("ButtonStart")
+        Combo("ComboBoxSizingMen").SelectedIndex = 3
+        Click("ButtonLoadDesignScreen")
+    End Sub
+
+    Public Shared Function IsBlack(ByVal B As Bitmap, ByVal X As Integer, ByVal Y As Integer) As Boolean
+        Return B.GetPixel(X, Y).ToArgb = Color.Black.ToArgb
+    End Function
+
+    ''' <summary>The lowest pixel row that holds black, and its leftmost and rightmost black pixels.</summary>
+    Public Shared Function Bottom(ByVal B As Bitmap) As Integer()
+        For Y = B.Height - 1 To 0 Step -1
+            Dim L As Integer = -1, R As Integer = -1
+            For X = 0 To B.Width - 1
+                If IsBlack(B, X, Y) Then
+                    If L < 0 Then L = X
+                    R = X
+                End If
+            Next
+            If L >= 0 Then Return New Integer() {Y, L, R}
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>A text of every pixel, to tell two pictures apart.</summary>
+    Public Shared Function Print(ByVal B As Bitmap) As String
+        Dim S As New Text.StringBuilder
+        For Y = 0 To B.Height - 1
+            For X = 0 To B.Width - 1
+                S.Append(If(IsBlack(B, X, Y), "1"c, "0"c))
+            Next
+        Next
+        Return S.ToString
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Form.Dispose()
