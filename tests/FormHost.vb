@@ -9,13 +9,14 @@ Imports System.Reflection
 Public Class FormHost
     Implements IDisposable
 
-    Public Shared ReadOnly FOLDER As String = Path.GetDirectoryName(GetType(LorroRel.Form1).Assembly.Location)
+    Public Shared ReadOnly FOLDER As String = Path.GetDirectoryName(New Uri(GetType(LorroRel.Form1).Assembly.CodeBase).LocalPath)
     Public ReadOnly Form As New LorroRel.Form1
     Private Const ALL As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
 
     Public Sub New()
         Me("PATHNAME") = FOLDER
         Me("UMPATH") = FOLDER & "\RESOURCES\MANUALXV.HTM"
+        Answer(DialogResult.OK)
         Form.Show()
         Application.DoEvents()
     End Sub
@@ -96,7 +97,29 @@ Public Class FormHost
         Return S.ToString
     End Function
 
+    Private WithEvents ANSWERER As New Timer With {.Interval = 100}
+    Private REPLY As DialogResult
+    ''' <summary>The message of each message box answered, or the title of each other dialog.</summary>
+    Public ReadOnly ASKED As New List(Of String)
+
+    ''' <summary>Answers every dialog and message box that opens from now on with R (at first OK).</summary>
+    Public Sub Answer(ByVal R As DialogResult)
+        REPLY = R
+        ANSWERER.Start()
+    End Sub
+
+    Private Sub ANSWERER_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles ANSWERER.Tick
+        For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If F IsNot Form Then
+                Dim TEXT As FieldInfo = F.GetType.GetField("msgbox_text", ALL)
+                ASKED.Add(If(TEXT Is Nothing, F.Text, TEXT.GetValue(F)))
+                F.DialogResult = REPLY
+            End If
+        Next
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        ANSWERER.Stop()
         Form.Dispose()
     End Sub
 End Class
