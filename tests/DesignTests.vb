@@ -56,6 +56,21 @@ Public Class DesignTests
     End Sub
 
     <Fact>
+    Public Sub DesignScreenListsChangeTheNecklineAndRedraw()
+        Using H As New FormHost
+            H.Design()
+            Dim BEFORE As String = FormHost.Print(H.Picture("PictureBox_DesignFL"))
+            H.Combo("ComboBoxDesignFrontNecklines").SelectedIndex = 4
+            H.Combo("ComboBoxDesignBackNecklines").SelectedIndex = 11
+            Assert.Equal(4.0F, CSng(H("NF")))
+            Assert.Equal(11.0F, CSng(H("NB")))
+            Assert.Equal("V-NECK", H.Combo("ComboBoxNeckFront").Text)
+            Assert.Equal("V-NECK", H.Combo("ComboBoxDesignFrontNecklines").Text)
+            Assert.NotEqual(BEFORE, FormHost.Print(H.Picture("PictureBox_DesignFL")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheRightFrontMirrorsTheLeftFront()
         Using H As New FormHost
             H.Design()

@@ -57,6 +57,8 @@ Public Class FileTests
                 CType(H("RadioButtonRagStraight"), RadioButton).Checked = True
                 H.Combo("ComboBoxNeckFront").SelectedIndex = 4
                 H.Num("NumericUpDownRG").Value = 14
+                H.Num("NumericUpDownTensionMain").Value = 7
+                H.Num("NumericUpDownNeedles").Value = 180
                 CType(H("TextBoxNAME"), TextBox).Text = "ANNA"
                 CType(H("TextBoxYarnName"), TextBox).Text = "LAMBSWOOL"
                 CType(H("TextBoxComments"), TextBox).Text = "FIRST LINE" & vbCrLf & "SECOND LINE"
@@ -68,6 +70,8 @@ Public Class FileTests
                 H.Run("GetMeasurements")
                 Assert.Equal(38D, H.Num("NumericUpDown_Chest").Value)
                 Assert.Equal(14D, H.Num("NumericUpDownRG").Value)
+                Assert.Equal(7D, H.Num("NumericUpDownTensionMain").Value)
+                Assert.Equal(180D, H.Num("NumericUpDownNeedles").Value)
                 Assert.True(CType(H("RadioButtonRagStraight"), RadioButton).Checked)
                 Assert.Equal("V-NECK", H.Combo("ComboBoxNeckFront").Text)
                 Assert.Equal("ANNA", CType(H("TextBoxNAME"), TextBox).Text)
