@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>Pattern text, graphics grids, cut-and-sew pages, the Paint round trip and collars.</summary>
 Public Class OutputTests
 
