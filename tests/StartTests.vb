@@ -39,6 +39,16 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub ClosingAsksWhetherToSaveThePattern()
+        Using H As New FormHost
+            H.Answer(DialogResult.No)
+            H.Form.Close()
+            Assert.Contains("DO YOU WANT TO SAVE CURRENT PATTERN INFORMATION?", H.ASKED)
+            Assert.False(H.Form.Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ScreenSizeGrowsAndShrinksByATenth()
         Using H As New FormHost
             Dim WIDE As Integer = H.Form.Width
