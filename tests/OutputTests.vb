@@ -1,9 +1,10 @@
 ''' <summary>Pattern text, graphics grids, cut-and-sew pages, the Paint round trip and collars.</summary>
 Public Class OutputTests
 
+    Private Shared ReadOnly LOG As String = Path.Combine(FormHost.FOLDER, "STANDIN.LOG")
+
     ''' <summary>Waits for the stand-ins' report of a file name in STANDIN.LOG.</summary>
     Private Shared Function Reported(ByVal NAME As String) As Boolean
-        Dim LOG As String = Path.Combine(FormHost.FOLDER, "STANDIN.LOG")
         For I = 1 To 50
             If File.Exists(LOG) AndAlso File.ReadAllText(LOG).Contains(NAME) Then Return True
             Threading.Thread.Sleep(100)
@@ -46,6 +47,7 @@ Public Class OutputTests
                 Assert.True(CType(H(SAMPLE(2)), RadioButton).Checked)
             Next
             Assert.Contains(H.ASKED, Function(M) M.Contains("ONLY PRINTOUT EXAMPLES"))
+            File.Delete(LOG)
             H.Click("ButtonTextToWordpad")
             Assert.True(File.Exists(Path.Combine(FormHost.FOLDER, "PELRINEX_XV_Pattern")))
             Assert.True(Reported("WORDPAD stand-in: PELRINEX_XV_Pattern"))
@@ -146,6 +148,7 @@ Public Class OutputTests
     Public Sub ToPaintAndFromPaintRoundTripThePanelPicture()
         Using H As New FormHost
             H.Design()
+            File.Delete(LOG)
             H.Click("ToolStripMenuItemCopyBack")
             ' The picture is saved under PATHNAME & "\PANEL_B.BMP", a name that libgdiplus takes
             ' as it stands (MONO_IOMAP does not reach it), and loaded back under the same name.
