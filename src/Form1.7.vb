@@ -60,9 +60,7 @@ Partial Public Class Form1
         End Select
         PanelTo(P, 0, TOPH)
 
-        Dim SIZE As Single = SLEEVELONG
-        If SLEEVEWIDE > SIZE Then SIZE = SLEEVEWIDE
-        Dim G As Graphics = PanelGraphics(B, 0, SLEEVELONG, SIZE, ANGLE_S, False)
+        Dim G As Graphics = PanelGraphics(B, 0, SLEEVELONG, Max(SLEEVELONG, SLEEVEWIDE), ANGLE_S, False)
         PanelHalves(G, P)
         PictureBox_DesignS.Image = B
         PictureBox_CopyDesignS.Image = B
