@@ -1,6 +1,7 @@
 ' STAND-IN for Visual Basic's My.Computer.Clipboard, compiled into the program. Under Mono the
 ' system clipboard takes an image but gives Nothing back, and FrontRPanel copies the left front
 ' through it. This keeps the last image in the process and also hands it to the system clipboard.
+' It keeps PNG data and reads a new Bitmap from it, as libgdiplus's RotateFlip leaves a New Bitmap(image) copy unflipped.
 Namespace My
 
     Partial Friend Class MyComputer
@@ -14,17 +15,19 @@ Namespace My
     End Class
 
     Friend Class ComputerClipboard
-        Private LASTIMAGE As Image
+        Private LASTIMAGE As Byte()
 
         Public Sub SetImage(ByVal IMAGE As Image)
             System.Windows.Forms.Clipboard.SetImage(IMAGE)
-            LASTIMAGE = New Bitmap(IMAGE)
+            Dim DATA As New IO.MemoryStream
+            IMAGE.Save(DATA, Imaging.ImageFormat.Png)
+            LASTIMAGE = DATA.ToArray
         End Sub
 
         ' A new copy each time, as the system clipboard gives.
         Public Function GetImage() As Image
             If LASTIMAGE Is Nothing Then Return Nothing
-            Return New Bitmap(LASTIMAGE)
+            Return New Bitmap(New IO.MemoryStream(LASTIMAGE))
         End Function
     End Class
 

@@ -76,8 +76,12 @@ Public Class DesignTests
             H.Design()
             Dim L As Bitmap = H.Picture("PictureBox_DesignFL"), R As Bitmap = H.Picture("PictureBox_DesignFR")
             Dim HEM() As Integer = FormHost.Bottom(L)
-            Assert.True(FormHost.IsBlack(R, L.Width - 1 - HEM(1), HEM(0)))
-            Assert.True(FormHost.IsBlack(R, L.Width - 1 - HEM(2), HEM(0)))
+            Assert.Equal(L.Size, R.Size)
+            For Y = 0 To L.Height - 1
+                For X = 0 To L.Width - 1
+                    If R.GetPixel(L.Width - 1 - X, Y).ToArgb <> L.GetPixel(X, Y).ToArgb Then Assert.True(False, $"({X}, {Y}) is not mirrored")
+                Next
+            Next
             ' The half-front hem is half the back's, about 80 stitches' worth.
             Dim EXPECTED As Single = 0.99 * L.Width * (H("RIBWIDE") / 4) / H("SCALEWIDE")
             Assert.InRange(HEM(2) - HEM(1), EXPECTED - 2, EXPECTED + 2)
