@@ -144,24 +144,38 @@ Public Class OutputTests
         End Using
     End Sub
 
+    ''' <summary>Makes Paint's edit: a blue pixel in the named file in the program folder.</summary>
+    Private Shared Sub Paint(ByVal NAME As String)
+        Dim PAINTED As String = Path.Combine(FormHost.FOLDER, NAME)
+        Using B As New Bitmap(PAINTED), EDITED As New Bitmap(B)
+            EDITED.SetPixel(3, 3, Color.Blue)
+            B.Dispose()
+            EDITED.Save(PAINTED, Imaging.ImageFormat.Bmp)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ToPaintAndFromPaintRoundTripThePanelPicture()
         Using H As New FormHost
             H.Design()
             File.Delete(LOG)
             H.Click("ToolStripMenuItemCopyBack")
-            ' The picture is saved under PATHNAME & "\PANEL_B.BMP", a name that libgdiplus takes
-            ' as it stands (MONO_IOMAP does not reach it), and loaded back under the same name.
-            Dim PAINTED As String = H("FILENAME")
-            Assert.True(Reported("MSPAINT stand-in: PANEL_B.BMP"))
-            Using B As New Bitmap(PAINTED), EDITED As New Bitmap(B)
-                EDITED.SetPixel(3, 3, Color.Blue)
-                B.Dispose()
-                EDITED.Save(PAINTED, Imaging.ImageFormat.Bmp)
-            End Using
+            Assert.True(Reported("MSPAINT stand-in: PANEL_B.BMP ("))
+            Assert.Matches("PANEL_B\.BMP \(\d+ bytes\)", File.ReadAllText(LOG))
+            Paint("PANEL_B.BMP")
             H.Click("ToolStripMenuItemPasteBack")
             Assert.Equal(Color.Blue.ToArgb, H.Picture("PictureBox_DesignB").GetPixel(3, 3).ToArgb)
             Assert.Same(H.Picture("PictureBox_DesignB"), H.Picture("PictureBox_CopyDesignB"))
+            ' The freestyle grid goes out and comes back onto the sleeve box.
+            File.Delete(LOG)
+            H.Click("ToolStripMenuItemCopyFreeStyle")
+            Assert.True(Reported("MSPAINT stand-in: FREESTYLE.BMP ("))
+            Assert.Matches("FREESTYLE\.BMP \(\d+ bytes\)", File.ReadAllText(LOG))
+            Paint("FREESTYLE.BMP")
+            H.Click("ToolStripMenuItemPasteFreeStyle")
+            Assert.DoesNotContain(H.ASKED, Function(M) M.Contains("COULD NOT BE LOCATED"))
+            Assert.Equal(Color.Blue.ToArgb, H.Picture("PictureBox_DesignS").GetPixel(3, 3).ToArgb)
+            Assert.Same(H.Picture("PictureBox_DesignS"), H.Picture("PictureBoxGraphicsLarge"))
         End Using
     End Sub
 
