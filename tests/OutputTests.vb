@@ -144,35 +144,31 @@ Public Class OutputTests
         End Using
     End Sub
 
-    ''' <summary>Makes Paint's edit: a blue pixel in the named file in the program folder.</summary>
-    Private Shared Sub Paint(ByVal NAME As String)
+    ''' <summary>Sends NAME to the Paint stand-in with COPY, which must find it, makes Paint's edit
+    ''' (a blue pixel in NAME in the program folder) and loads it back with PASTE.</summary>
+    Private Shared Sub PaintTrip(ByVal H As FormHost, ByVal COPY As String, ByVal NAME As String, ByVal PASTE As String)
+        File.Delete(LOG)
+        H.Click(COPY)
+        Assert.True(Reported("MSPAINT stand-in: " & NAME & " ("))
+        Assert.Matches(Text.RegularExpressions.Regex.Escape(NAME) & " \(\d+ bytes\)", File.ReadAllText(LOG))
         Dim PAINTED As String = Path.Combine(FormHost.FOLDER, NAME)
         Using B As New Bitmap(PAINTED), EDITED As New Bitmap(B)
             EDITED.SetPixel(3, 3, Color.Blue)
             B.Dispose()
             EDITED.Save(PAINTED, Imaging.ImageFormat.Bmp)
         End Using
+        H.Click(PASTE)
     End Sub
 
     <Fact>
     Public Sub ToPaintAndFromPaintRoundTripThePanelPicture()
         Using H As New FormHost
             H.Design()
-            File.Delete(LOG)
-            H.Click("ToolStripMenuItemCopyBack")
-            Assert.True(Reported("MSPAINT stand-in: PANEL_B.BMP ("))
-            Assert.Matches("PANEL_B\.BMP \(\d+ bytes\)", File.ReadAllText(LOG))
-            Paint("PANEL_B.BMP")
-            H.Click("ToolStripMenuItemPasteBack")
+            PaintTrip(H, "ToolStripMenuItemCopyBack", "PANEL_B.BMP", "ToolStripMenuItemPasteBack")
             Assert.Equal(Color.Blue.ToArgb, H.Picture("PictureBox_DesignB").GetPixel(3, 3).ToArgb)
             Assert.Same(H.Picture("PictureBox_DesignB"), H.Picture("PictureBox_CopyDesignB"))
             ' The freestyle grid goes out and comes back onto the sleeve box.
-            File.Delete(LOG)
-            H.Click("ToolStripMenuItemCopyFreeStyle")
-            Assert.True(Reported("MSPAINT stand-in: FREESTYLE.BMP ("))
-            Assert.Matches("FREESTYLE\.BMP \(\d+ bytes\)", File.ReadAllText(LOG))
-            Paint("FREESTYLE.BMP")
-            H.Click("ToolStripMenuItemPasteFreeStyle")
+            PaintTrip(H, "ToolStripMenuItemCopyFreeStyle", "FREESTYLE.BMP", "ToolStripMenuItemPasteFreeStyle")
             Assert.DoesNotContain(H.ASKED, Function(M) M.Contains("COULD NOT BE LOCATED"))
             Assert.Equal(Color.Blue.ToArgb, H.Picture("PictureBox_DesignS").GetPixel(3, 3).ToArgb)
             Assert.Same(H.Picture("PictureBox_DesignS"), H.Picture("PictureBoxGraphicsLarge"))
