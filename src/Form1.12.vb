@@ -250,6 +250,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub OKSize()
         Cursor = Cursors.WaitCursor
+        ' Kept values are in the shown unit. Back in inches, a size with no row is scaled only once.
+        If RadioButtonCM.Checked = True Then LENGTH = LENGTH / 2.54 : CHEST = CHEST / 2.54 : ARMHOLE = ARMHOLE / 2.54 : SLEEVE = SLEEVE / 2.54 : CUFFWIDE = CUFFWIDE / 2.54
         Select Case SEX
             Case 1
                 ' Men's chest equals the size number.

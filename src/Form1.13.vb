@@ -429,7 +429,7 @@ Partial Public Class Form1
         End If
         SaveFileDialog1.DefaultExt = "JPG"
         SaveFileDialog1.Filter = "JPG files (*.jpg)|*.jpg|Bitmap files (*.bmp)|*.bmp|All files (*.*)|*.*"
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
         If SaveFileDialog1.FileName = "" Then Exit Sub
         'Save the contents of the panel PictureBox to file.
         Select Case SaveFileDialog1.FilterIndex        'Save as file type selected.
@@ -470,7 +470,7 @@ Partial Public Class Form1
         SaveFileDialog1.DefaultExt = "RTF"
         SaveFileDialog1.AddExtension = True
         SaveFileDialog1.Filter = "Rich Text files (*.RTF)|*.RTF|Text files (*.TXT)|*.TXT|All files (*.*)|*.*"
-        SaveFileDialog1.ShowDialog()              ' Make certain the file is saved in WordPad-ready format.
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = "" ' Make certain the file is saved in WordPad-ready format.
         If SaveFileDialog1.FileName <> "" Then
             ' SaveFile with only a path writes rich text format whichever filter or extension was
             ' chosen.

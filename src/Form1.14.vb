@@ -215,10 +215,18 @@ Partial Public Class Form1
     End Sub
     Private Sub ToolStripMenuGraphicToClip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
         ToolStripMenuGraphicToClip.Click
+        If PictureBoxGraphicsLarge.Image Is Nothing Then
+            MsgBox("Click the panel picture to copy!")
+            Exit Sub
+        End If
         My.Computer.Clipboard.SetImage(PictureBoxGraphicsLarge.Image)
         MsgBox("The Large Graphic Box has been copied to the clipboard for pasting!")
     End Sub
     Private Sub ToolStripMenuGraphicToPAINT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuGraphicToPAINT.Click
+        If PictureBoxGraphicsLarge.Image Is Nothing Then
+            MsgBox("Click the panel picture to paint!")
+            Exit Sub
+        End If
         FILENAME = PATHNAME & "\LARGEPANEL.JPG"
         PictureBoxGraphicsLarge.Image.Save(FILENAME, Imaging.ImageFormat.Jpeg)          'SAVE AS JPEG
         MSPAINTPATH.Arguments = "LARGEPANEL.JPG"
@@ -227,6 +235,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToPATTERNOUTPUTToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToPatternOutputToolStripMenuItem.Click
+        If PictureBoxGraphicsLarge.Image Is Nothing Then
+            MsgBox("Click the panel picture to add!")
+            Exit Sub
+        End If
         My.Computer.Clipboard.SetImage(PictureBoxGraphicsLarge.Image)
         ' Paste puts the image at the caret and replaces any selected text.
         RichTextBoxOutput.Paste()

@@ -13,7 +13,7 @@ Partial Public Class Form1
         SaveFileDialog1.DefaultExt = True
         SaveFileDialog1.AddExtension = True
         SaveFileDialog1.Filter = ("PELRINEX Info files (*.DMO)|*.DMO|All files (*.*)|*.*")
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
 
         If SaveFileDialog1.FileName <> "" Then
             ' File number 1 is shared with SaveMeasurements and GetMeasurements. It must be closed
@@ -63,7 +63,7 @@ Partial Public Class Form1
         SaveFileDialog1.DefaultExt = True
         SaveFileDialog1.AddExtension = True
         SaveFileDialog1.Filter = ("PELRINEX Size files (*.SIZ)|*.SIZ|All files (*.*)|*.*")
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
         If SaveFileDialog1.FileName <> "" Then
             FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
             PrintLine(1, _

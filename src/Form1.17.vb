@@ -273,6 +273,8 @@ Partial Public Class Form1
                             slong = 5 * PAPERLONG
                     End Select
             End Select
+            ' A click beside the page columns or below the fifth row picks no page.
+            If swide = nwide Or slong = nlong Then Exit Sub
             ' Row edges convert from units to bitmap pixels the same way. Example: a 1000 px
             ' bitmap spanning 50 units with PAPERLONG 10 puts the second row at 200 to 400 px.
             nlong = bmap.Height * nlong / (SCALELONG / CM)
@@ -323,9 +325,9 @@ Partial Public Class Form1
             RadioButtonSideways.Checked = True
             HOLDCUTSEWSideways = 0
         End If
-        ' Cancel always restores the Back panel picture. It passes the picture through the
+        ' DrawGrid reloads the selected panel's picture. The large picture passes through the
         ' clipboard, which replaces any page copied there.
-        My.Computer.Clipboard.SetImage(PictureBoxGraphicsBack.Image)
+        My.Computer.Clipboard.SetImage(PictureBoxGraphicsLarge.Image)
         PictureBoxGraphicsLarge.Image = My.Computer.Clipboard.GetImage
         GRIDTYPE = 3
         DrawGrid()

@@ -71,10 +71,12 @@ Partial Public Class Form1
 				' straight diagonal from the notch corner to the neck edge. X = 4, YF = 3,
 				' NOTCHLONG = 1 and NOTCHWIDE = 2 give 1 + 1 + √13, about 5.61 units.
 				FRONTSTITCHES = STG * (NOTCHLONG + NOTCHWIDE / 2) + STG * ((X - NOTCHWIDE / 2) ^ 2 + (YF - NOTCHLONG) ^ 2) ^ 0.5
-			' No length is computed for these. Their trim lines under COLLARTYPE 5 use NECKLONGF
-			' and NECKWIDE directly, and FRONTSTITCHES keeps whatever value it already held.
+			' As their trims under COLLARTYPE 5: a square neck runs half the width across and then
+			' straight up, a boat neck straight across.
 			Case 11
+				FRONTSTITCHES = STG * (X + YF)
 			Case 12
+				FRONTSTITCHES = STG * X
 		End Select
 		'==================================================================
 		GroupBoxLapel.Visible = False

@@ -29,6 +29,10 @@ Public Class FileTests
                 H.Combo("ComboBoxNeckBack").SelectedIndex = 5
                 CType(H("SaveFileDialog1"), SaveFileDialog).FileName = NAME
                 H.Click("ButtonSizingSave")
+                ' A cancelled save leaves the file as it was.
+                H.Answer(DialogResult.Cancel)
+                H.Combo("ComboBoxSizingMen").SelectedIndex = 0
+                H.Click("ButtonSizingSave")
             End Using
             Assert.Equal(80, File.ReadAllText(NAME).Split(New Char() {" "c, vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Length)
             Using H As New FormHost
@@ -63,6 +67,9 @@ Public Class FileTests
                 CType(H("TextBoxYarnName"), TextBox).Text = "LAMBSWOOL"
                 CType(H("TextBoxComments"), TextBox).Text = "FIRST LINE" & vbCrLf & "SECOND LINE"
                 CType(H("SaveFileDialog1"), SaveFileDialog).FileName = NAME
+                H.Click("ButtonPatternSave")
+                H.Answer(DialogResult.Cancel)
+                CType(H("TextBoxNAME"), TextBox).Text = "BEA"
                 H.Click("ButtonPatternSave")
             End Using
             Using H As New FormHost

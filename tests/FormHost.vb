@@ -113,7 +113,12 @@ Public Class FormHost
             If F IsNot Form Then
                 Dim TEXT As FieldInfo = F.GetType.GetField("msgbox_text", ALL)
                 ASKED.Add(If(TEXT Is Nothing, F.Text, TEXT.GetValue(F)))
-                F.DialogResult = REPLY
+                ' A common dialog takes an answer of OK only from its own accept button.
+                If REPLY = DialogResult.OK AndAlso F.AcceptButton IsNot Nothing AndAlso F.GetType.FullName.Contains("CommonDialog") Then
+                    F.AcceptButton.PerformClick()
+                Else
+                    F.DialogResult = REPLY
+                End If
             End If
         Next
     End Sub

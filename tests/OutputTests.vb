@@ -57,6 +57,7 @@ Public Class OutputTests
     <Fact>
     Public Sub TextFromFileReadsPlainTextOrRichText()
         Dim PLAIN As String = Path.Combine(FormHost.FOLDER, "PANEL.TXT")
+        Dim SAVED As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N") & ".RTF")
         Try
             Using H As New FormHost
                 Dim DIALOG As OpenFileDialog = CType(H("OpenFileDialog1"), OpenFileDialog)
@@ -73,9 +74,17 @@ Public Class OutputTests
                 DIALOG.FilterIndex = 1
                 H.Run("OpenFile")
                 Assert.Equal("CAST ON", TEXT.Text.Trim)
+                ' Saved, then a cancelled save over it leaves the saved text.
+                CType(H("SaveFileDialog1"), SaveFileDialog).FileName = SAVED
+                H.Click("ButtonTextToFile")
+                TEXT.Text = "CAST OFF"
+                H.Answer(DialogResult.Cancel)
+                H.Click("ButtonTextToFile")
+                Assert.Contains("CAST ON", File.ReadAllText(SAVED))
             End Using
         Finally
             File.Delete(PLAIN)
+            File.Delete(SAVED)
         End Try
     End Sub
 
@@ -141,6 +150,24 @@ Public Class OutputTests
             Assert.Equal(0.0F, CSng(H("XWIDE")))
             Assert.False(CType(H("PanelCutNSew"), Panel).Visible)
             Assert.NotNull(LARGE.Image)
+            ' A click below the fifth row of a long panel picks no page.
+            H.Num("NumericUpDown_Length").Value = 40
+            H.Click("ToolStripButtonDRAW")
+            H.Click("ToolStripButtonCutNSew")
+            H.Run("PictureBoxGraphicsLarge_MouseDown", LARGE, New MouseEventArgs(MouseButtons.Left, 1, LARGE.Width \ 2 + 5, LARGE.Height - 1, 0))
+            Assert.Same(PAGE, CType(H("PictureBoxCutNSew"), PictureBox).Image)
+        End Using
+        ' A picture opened onto the graphics screen stays there after Cancel.
+        Using H As New FormHost
+            H.Design()
+            Dim LARGE As PictureBox = CType(H("PictureBoxGraphicsLarge"), PictureBox)
+            LARGE.Image = New Bitmap(300, 400)
+            CType(H("TabControl1"), TabControl).SelectedTab = CType(H("TabPageGraphics"), TabPage)
+            Application.DoEvents()
+            H.Click("ToolStripButtonCutNSew")
+            H.Run("PictureBoxGraphicsLarge_MouseDown", LARGE, New MouseEventArgs(MouseButtons.Left, 1, LARGE.Width \ 2 + 5, 5, 0))
+            H.Click("ButtonCutNSewCancel")
+            Assert.Equal(300, LARGE.Image.Width)
         End Using
     End Sub
 
@@ -200,6 +227,10 @@ Public Class OutputTests
             Dim STG As Single = H("STG"), F As Double = 2.4 / 1.57
             Assert.Equal(STG * 2 * (4 ^ F + 1 ^ F) ^ (1 / F), CDbl(H("BACKSTITCHES")), 2)
             Assert.Equal(STG * (4 ^ 2 + 4 ^ 2) ^ 0.5, CDbl(H("FRONTSTITCHES")), 2)
+            ' A square neck runs half the width across and then its depth up.
+            H.Combo("ComboBoxNeckFront").SelectedIndex = 11
+            H.Combo("ComboBoxCollars1").SelectedIndex = 0
+            Assert.Equal(STG * (4 + CSng(H("YF"))), CDbl(H("FRONTSTITCHES")), 2)
             Assert.NotNull(CType(H("PictureBoxCollars"), PictureBox).Image)
         End Using
     End Sub

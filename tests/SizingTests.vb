@@ -37,6 +37,10 @@ Public Class SizingTests
             Assert.Equal(2.54F, CSng(H("CM")))
             H.Combo("ComboBoxSizingMen").SelectedIndex = 3
             Assert.Equal(101.6D, Math.Round(H.Num("NumericUpDown_Chest").Value, 3))
+            ' An emptied list has no row and keeps the size, scaled once.
+            H.Combo("ComboBoxSizingMen").SelectedIndex = -1
+            Assert.Equal(101.6D, Math.Round(H.Num("NumericUpDown_Chest").Value, 3))
+            Assert.Equal(3.81D, Math.Round(H.Num("NumericUpDown_Riblong").Value, 3))
             CType(H("RadioButtonInch"), RadioButton).Checked = True
             H.Combo("ComboBoxSizingMen").SelectedIndex = 4
             H.Click("ButtonConvertInch_CM")
