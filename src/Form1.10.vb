@@ -128,6 +128,7 @@ Partial Public Class Form1
         'Reset HEIGHTADJUST and WIDTHADJUST to the inverse of their original value for next time AdJUST_SCREEN is called
         HEIGHTADJUST = 1 / HEIGHTADJUST
         WIDTHADJUST = 1 / WIDTHADJUST
+        GRAPHICS.Dispose()
 
     End Sub
 

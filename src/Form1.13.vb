@@ -629,6 +629,7 @@ Partial Public Class Form1
         gr.ScaleTransform(X / Y, 1, Drawing.Drawing2D.MatrixOrder.Prepend)
         ' Draw the panel image into the original bitmap image
         gr.DrawImage(PictureBoxGraphicsLarge.Image, 0, 0, rect, GraphicsUnit.Pixel)
+        gr.Dispose()
         ' Assign the original bitmap to PictureBoxCutNSew
         PictureBoxCutNSew.Image = original
         My.Computer.Clipboard.SetImage(PictureBoxCutNSew.Image)         ' Puts scaled image into clipboard for copying to Rich Text Box

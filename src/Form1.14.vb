@@ -280,6 +280,7 @@ Partial Public Class Form1
         ' rectangle fills the new image exactly.
         DestGFullPanel.ScaleTransform(CUTSEWSCALE * SCALEWIDE / XWIDE, CUTSEWSCALE * SCALELONG / YLONG, Drawing2D.MatrixOrder.Prepend)
         DestGFullPanel.DrawImage(PictureBoxGraphicsLarge.Image, 0, 0, destRegFR, GraphicsUnit.Pixel)
+        DestGFullPanel.Dispose()
         PictureBoxCutNSew.Image = IMAGECUTNSEW                                               'CONSTRAINED IMAGE
         My.Computer.Clipboard.SetImage(PictureBoxCutNSew.Image)
 

@@ -96,6 +96,7 @@ Partial Public Class Form1
         End If
         If OpenFileDialog1.FileName <> "" Then
             FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
+            Try
             X = 0
             While Not EOF(1)
                 ' The first 90 fields are read with Input into T. Every later pass first discards
@@ -324,7 +325,9 @@ Partial Public Class Form1
                         COMMENTS = RESPONSES
                 End Select
             End While
+            Finally
             FileClose(1)
+            End Try
         End If
         ' Setting a NumericUpDown Value outside its Minimum and Maximum throws. Loaded values must
         ' fit the control ranges. A .SIZ file leaves RG, SG and the fields after 80 at their

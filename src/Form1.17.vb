@@ -150,12 +150,13 @@ Partial Public Class Form1
     ''' This also handles MouseDoubleClick, so a right double-click advances GRIDTYPE twice.
     ''' </summary>
     Private Sub PictureBoxGraphicsLarge_Mouseclick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxGraphicsLarge.MouseDoubleClick, PictureBoxGraphicsLarge.MouseClick
-        If e.Button = Windows.Forms.MouseButtons.Right Then
-            ' Right clicks step through the grid types and wrap from 5 to 0. Left clicks keep the
-            ' type but still reset INCREMENT and redraw. Only type 1 uses 1-unit spacing.
+        If e.Button = Windows.Forms.MouseButtons.Right And GRIDTYPE <> -1 Then
+            ' Right clicks step through the grid types and wrap from 5 or more to 0; page
+            ' selection (-1) keeps its type. Left clicks keep the type but still reset INCREMENT
+            ' and redraw. Only type 1 uses 1-unit spacing.
             GRIDTYPE = GRIDTYPE + 1
         End If
-        If GRIDTYPE = 5 Then
+        If GRIDTYPE >= 5 Then
             GRIDTYPE = 0
         End If
         If GRIDTYPE = 1 Then
@@ -287,6 +288,7 @@ Partial Public Class Form1
             Dim g As Graphics = Graphics.FromImage(imageView)
             ' Copies only the page rectangle to the origin of the new bitmap.
             g.DrawImage(PictureBoxGraphicsLarge.Image, 0, 0, rect, GraphicsUnit.Pixel)
+            g.Dispose()
             PictureBoxCutNSew.Image = imageView
             ' Page size in inches comes from the image DPI. A non-zero XWIDE marks a selected page
             ' and blocks the grid buttons until Cancel sets it back to 0.
@@ -317,6 +319,7 @@ Partial Public Class Form1
 
     Private Sub ButtonCutNSewCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCutNSewCancel.Click
         PictureBoxCutNSew.Visible = False
+        PictureBoxCutNSew.Image = Nothing
         PanelCutNSew.Visible = False
         XWIDE = 0
         YLONG = 0
@@ -476,6 +479,7 @@ Partial Public Class Form1
         g.ScaleTransform(CUTSEWSCALE * PAPERWIDE / XWIDE, CUTSEWSCALE * PAPERLONG / YLONG, System.Drawing.Drawing2D.MatrixOrder.Prepend)
         'draw the part of the image from the source that is viewable on screen to our non-viewable bitmap
         g.DrawImage(PictureBoxCutNSew.Image, 0, 0, rect, GraphicsUnit.Pixel)
+        g.Dispose()
         ' The print buttons paste this clipboard image into RichTextBoxCollars, so this must run
         ' before their Paste.
         PictureBoxCutNSewCopy.Image = imageView

@@ -300,6 +300,7 @@ Partial Public Class Form1
         End Select
         ' The drawn copy replaces the large view's image.
         PictureBoxGraphicsLarge.Image = bmp
+        graph.Dispose() : pen.Dispose() : pen0.Dispose() : pen1.Dispose() : pen3.Dispose() : drawFont.Dispose() : drawFormat.Dispose()
     End Sub
     Private Sub ComboBoxCollars1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxCollars1.SelectedIndexChanged
         ' Both lists set the same fields, so picking in one blanks the other's text to leave a

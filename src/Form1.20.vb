@@ -110,7 +110,7 @@ Partial Public Class Form1
                 COMPOSITEgraphic.DrawLine(myPen4, CInt((STG * TRIMWIDE / 5) + FRONTSTITCHES + BACKSTITCHES / 2), -CInt(0.4 * MAXNEEDLE - RWG * TRIMWIDE * 5 / 6), CInt(FRONTSTITCHES + BACKSTITCHES / 2), -CInt(0.4 * MAXNEEDLE - RWG * TRIMWIDE))
                 'stripes if tuxedo shawl
                 COMPOSITEgraphic.DrawLine(MyPen, -CInt((STG * TRIMWIDE / 4) + FRONTSTITCHES + BACKSTITCHES / 2), -CInt(0.4 * MAXNEEDLE - RWG * TRIMWIDE * 3 / 6), CInt((STG * TRIMWIDE / 4) + FRONTSTITCHES + BACKSTITCHES / 2), -CInt(0.4 * MAXNEEDLE - RWG * TRIMWIDE * 3 / 6))
-                COMPOSITEgraphic.DrawLine(MyPen, -CInt((STG * TRIMWIDE / 4) + FRONTSTITCHES + BACKSTITCHES / 2), -CInt(0.4 * MAXNEEDLE - RWG * TRIMWIDE * 5 / 6), CInt((STG * TRIMWIDE / 4) + FRONTSTITCHES + BACKSTITCHES / 2), -CInt(0.4 * MAXNEEDLE - RWG * TRIMWIDE * 5 / 6))
+                COMPOSITEgraphic.DrawLine(MyPen, -CInt((STG * TRIMWIDE / 5) + FRONTSTITCHES + BACKSTITCHES / 2), -CInt(0.4 * MAXNEEDLE - RWG * TRIMWIDE * 5 / 6), CInt((STG * TRIMWIDE / 5) + FRONTSTITCHES + BACKSTITCHES / 2), -CInt(0.4 * MAXNEEDLE - RWG * TRIMWIDE * 5 / 6))
             Case 3
                 '        ''************************************************
                 COMPOSITEgraphic.DrawString("Knit : " & CInt(RWG * TRIMWIDE) & " Rows of " & CInt(2 * FRONTSTITCHES + BACKSTITCHES) & " Stitches", MyFont, Brushes.Black, -MAXNEEDLE / 2, -CInt(0.95 * MAXNEEDLE / 2))
@@ -122,7 +122,7 @@ Partial Public Class Form1
             Case 4
                 '        ''************************************************
                 COMPOSITEgraphic.DrawString("Knit " & CInt(RWG * TRIMWIDE) & " Rows Starting with " & CInt(2 * (FRONTSTITCHES) + BACKSTITCHES) & " Stitches", MyFont, Brushes.Black, -MAXNEEDLE / 2, -CInt(0.95 * MAXNEEDLE / 2))
-                COMPOSITEgraphic.DrawRectangle(myPen4, -CInt(FRONTSTITCHES + BACKSTITCHES / 2), -CInt(0.4 * MAXNEEDLE), CInt(2 * (FRONTSTITCHES) + BACKSTITCHES + 1), CInt(RWG * TRIMWIDE / 2))
+                COMPOSITEgraphic.DrawRectangle(myPen4, -CInt(FRONTSTITCHES + BACKSTITCHES / 2), -CInt(0.4 * MAXNEEDLE), CInt(2 * (FRONTSTITCHES) + BACKSTITCHES), CInt(RWG * TRIMWIDE / 2))
                 ' Below half depth the sides step in by STG*TRIMWIDE/12 stitches at five-sixths
                 ' depth and by STG*TRIMWIDE/4 at the last row. For example, STG 5 and TRIMWIDE 12
                 ' give 5 and then 15 stitches each side.
@@ -198,6 +198,9 @@ Partial Public Class Form1
         ' height. This keeps its right and bottom edges inside the bitmap; at full size they would
         ' fall past the last pixel.
         COMPOSITEgraphic.DrawRectangle(myPen4, -CInt(MAXNEEDLE / 2), -CInt(MAXNEEDLE / 2), CInt(8 + MAXNEEDLE), CInt(0.99 * MAXNEEDLE))
+        Dim OLD As Image = PictureBoxCollars.Image
         PictureBoxCollars.Image = COMPOSITEbmp
+        If OLD IsNot Nothing Then OLD.Dispose()
+        COMPOSITEgraphic.Dispose() : path.Dispose() : MyFont.Dispose() : MyPen.Dispose() : myPen4.Dispose()
     End Sub
 End Class

@@ -155,7 +155,7 @@ Public Class OutputTests
             H.Click("ToolStripButtonDRAW")
             H.Click("ToolStripButtonCutNSew")
             H.Run("PictureBoxGraphicsLarge_MouseDown", LARGE, New MouseEventArgs(MouseButtons.Left, 1, LARGE.Width \ 2 + 5, LARGE.Height - 1, 0))
-            Assert.Same(PAGE, CType(H("PictureBoxCutNSew"), PictureBox).Image)
+            Assert.Equal(0.0F, CSng(H("XWIDE")))
         End Using
         ' A picture opened onto the graphics screen stays there after Cancel.
         Using H As New FormHost
