@@ -18,8 +18,8 @@ Partial Public Class Form1
 		If CM = 1 Then UNITS = RadioButtonInch.Text Else UNITS = RadioButtonCM.Text
 		' Gauges are per unit of length. A zero gauge makes every division by STG give Infinity or
 		' NaN rather than throw, and those values appear in the text.
-		STG = CSng(NumericUpDownCollarSG.Value)
-		RWG = CSng(NumericUpDownCollarRG.Value)
+		STG = NumericUpDownCollarSG.Value
+		RWG = NumericUpDownCollarRG.Value
 		TENSIONC_M = NumericUpDownCollarTensionMain.Value
 		TENSIONC_R = NumericUpDownCollarTensionRib.Value
 		X = NECKWIDE / 2

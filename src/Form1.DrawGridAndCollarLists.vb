@@ -40,10 +40,9 @@ Partial Public Class Form1
                     SCALEFACTOR = NumericUpDownScalefactor.Value
                 End If
         End Select
-        Dim bit As Bitmap = PictureBoxGraphicsLarge.Image
         ' The grid is drawn on a copy, so the panel's own picture box keeps its undrawn image and
         ' each call starts from it.
-        Dim bmp As New Bitmap(bit)
+        Dim bmp As New Bitmap(PictureBoxGraphicsLarge.Image)
         Dim graph As Graphics = Graphics.FromImage(bmp)
         Dim state As Drawing2D.GraphicsState = graph.Save()
         Dim pen As New Pen(Color.Black, 1)

@@ -172,14 +172,14 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub NumericUpDown_NotchwideB_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Notchwide.ValueChanged
+    Private Sub NumericUpDown_Notchwide_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Notchwide.ValueChanged
         NOTCHWIDE = NumericUpDown_Notchwide.Value
         If TabControl1.SelectedIndex = 2 Then
             PanelDraw()
         End If
     End Sub
 
-    Private Sub NumericUpDown_NotchlongB_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Notchlong.ValueChanged
+    Private Sub NumericUpDown_Notchlong_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Notchlong.ValueChanged
         NOTCHLONG = NumericUpDown_Notchlong.Value
         If TabControl1.SelectedIndex = 2 Then
             PanelDraw()

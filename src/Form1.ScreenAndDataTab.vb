@@ -236,7 +236,7 @@ Partial Public Class Form1
         TabControl1.SelectTab(TabPageHelp)
     End Sub
 
-    Private Sub TabPageHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPageHelp.Enter
+    Private Sub TabPageHelp_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPageHelp.Enter
         ' The help anchor follows the user's state. The start screen leads to #Styles, a gold
         ' pattern type panel leads to #SampleOutput, and anything else opens the manual's top.
         If ButtonNewUser.Visible = True Then
@@ -316,7 +316,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub TabPageDesign_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPageDesign.Enter
+    Private Sub TabPageDesign_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPageDesign.Enter
 
         ' Each zero case sends the user to the tab where that value is entered.
         If CHEST = 0 Then
@@ -342,7 +342,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub TabPageGraphics_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPageGraphics.Enter
+    Private Sub TabPageGraphics_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPageGraphics.Enter
         'Copy graphics from the original pictureboxes to this screen (do it this way to prevent ring around outside edge of pictureboxes)
         PictureBoxGraphicsFrontR.Image = PictureBox_CopyDesignFR.Image
         PictureBoxGraphicsFrontL.Image = PictureBox_CopyDesignFL.Image
@@ -372,7 +372,7 @@ Partial Public Class Form1
         TabControl1.SelectTab(TabPageCollars)
     End Sub
 
-    Private Sub TabPageCollars_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPageCollars.Enter
+    Private Sub TabPageCollars_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPageCollars.Enter
         TextBoxCollarNeckF.Text = FRONTNECKLINE
         TextBoxCollarNeckB.Text = BACKNECKLINE
         TextBoxCollarNeckwide.Text = TextBoxNECKWIDE.Text

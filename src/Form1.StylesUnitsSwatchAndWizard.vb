@@ -124,8 +124,8 @@ Partial Public Class Form1
         End If
         ' Both gauge boxes are written after either branch, so a thrown error above leaves them
         ' unchanged.
-        NumericUpDownRG.Value = CType(RWS, Decimal)
-        NumericUpDownSG.Value = CType(STS, Decimal)
+        NumericUpDownRG.Value = RWS
+        NumericUpDownSG.Value = STS
         ' Recalculation and redraw come last, after UNITS, CM, HOLDCM and both gauge boxes already
         ' hold the new units.
         DataEntry() 'PULLTO DATACALC DATAENTRY TO SET USERNUMERICUPDOWN VALUES
@@ -169,15 +169,15 @@ conerror:
         SWATCHSTITCH = NumericUpDownSwatchStitches.Value
         ' Values of 1 or less are ignored, so the previous width or length is kept and the
         ' division below never uses zero.
-        If NumericUpDownSwatchWidth.Value > 1 Then SWATCHWIDE = CType(NumericUpDownSwatchWidth.Value, Single)
-        If NumericUpDownSwatchLength.Value > 1 Then SWATCHLONG = CType(NumericUpDownSwatchLength.Value, Single)
+        If NumericUpDownSwatchWidth.Value > 1 Then SWATCHWIDE = NumericUpDownSwatchWidth.Value
+        If NumericUpDownSwatchLength.Value > 1 Then SWATCHLONG = NumericUpDownSwatchLength.Value
         ' If no width and length above 1 have been entered yet, no gauge is set. For example, 20
         ' stitches over 4 gives SG = 5.
         If SWATCHWIDE > 1 And SWATCHLONG > 1 Then
             SG = SWATCHSTITCH / SWATCHWIDE
             RG = SWATCHROW / SWATCHLONG
-            NumericUpDownSG.Value = CType(SG, Decimal)   'MAIN PAGE INFO NumericUpDown
-            NumericUpDownRG.Value = CType(RG, Decimal)   'MAIN PAGE INFO NumericUpDown
+            NumericUpDownSG.Value = SG   'MAIN PAGE INFO NumericUpDown
+            NumericUpDownRG.Value = RG   'MAIN PAGE INFO NumericUpDown
         End If
     End Sub
 #End Region
