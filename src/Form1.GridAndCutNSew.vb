@@ -155,9 +155,9 @@ Partial Public Class Form1
             ' selection (-1) keeps its type. Left clicks keep the type but still reset INCREMENT
             ' and redraw. Only type 1 uses 1-unit spacing.
             GRIDTYPE = GRIDTYPE + 1
-        End If
-        If GRIDTYPE >= 5 Then
-            GRIDTYPE = 0
+            If GRIDTYPE >= 5 Then
+                GRIDTYPE = 0
+            End If
         End If
         If GRIDTYPE = 1 Then
             INCREMENT = 1

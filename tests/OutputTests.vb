@@ -116,6 +116,12 @@ Public Class OutputTests
                 SEEN.Add(FormHost.Print(H.Picture("PictureBoxGraphicsLarge")))
             Next
             Assert.Equal(6, SEEN.Count)
+            ' On the 1X1 design grid (7) a left click keeps the type and a right click wraps to 0.
+            Dim LARGE As PictureBox = CType(H("PictureBoxGraphicsLarge"), PictureBox)
+            H.Run("PictureBoxGraphicsLarge_Mouseclick", LARGE, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Assert.Equal(7.0F, CSng(H("GRIDTYPE")))
+            H.Run("PictureBoxGraphicsLarge_Mouseclick", LARGE, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+            Assert.Equal(0.0F, CSng(H("GRIDTYPE")))
             ' Grid only starts from a white page, then draws as the rows and stitches grid.
             H.Click("ToolStripMenuGraphicRSGridOnly")
             Assert.Equal(1.0F, CSng(H("GRIDTYPE")))
